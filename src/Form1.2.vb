@@ -6,7 +6,7 @@ Imports System.Web
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
 
         ListBox1.Items.Clear()
         Dim x As Integer = 0
@@ -51,7 +51,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub PictureBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseDown
 
         ReleaseCapture()
         ' ReleaseCapture must run first because the control took mouse capture on button-down.
@@ -340,7 +340,7 @@ Partial Public Class Form1
     ''' sender must expose a Name. Because it also runs for guanbi and zuixiao, those clicks clear
     ''' the page highlight and store their own name.
     ''' </summary>
-    Private Sub ydwz2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ydwz2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ydwz1.Click, ydwz2.Click, ydwz3.Click, ydwz4.Click, ydwz5.Click, ydwz6.Click, guanbi.Click, zuixiao.Click
 
         GroupBox1.Visible = False
         yidongkongzhi = sender.name
@@ -421,7 +421,7 @@ Partial Public Class Form1
     ''' crosses ydbeijing; that turns off every underline except the selected page's. guanbi and
     ''' zuixiao grow to 16 pt on hover and return to 14.25 pt over ydbeijing or PictureBox1.
     ''' </summary>
-    Private Sub ydwz1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ydwz1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ydwz1.MouseMove, ydwz2.MouseMove, ydwz3.MouseMove, ydwz4.MouseMove, ydwz5.MouseMove, ydwz6.MouseMove, ydbeijing.MouseMove, PictureBox1.MouseMove, guanbi.MouseMove, zuixiao.MouseMove
 
         Select Case sender.name
             Case "ydwz1"

@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub chushitirm_Tick(sender As Object, e As EventArgs)
+    Private Sub chushitirm_Tick(sender As Object, e As EventArgs) Handles chushitirm.Tick
         chushitirm.Enabled = False
         With ListView3
             .Clear()
@@ -44,7 +44,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub zhifudianji_Click(sender As Object, e As EventArgs)
+    Private Sub zhifudianji_Click(sender As Object, e As EventArgs) Handles zhifudianji.Click
         If (Me.denglua.Text = "") Then
             MsgBox("请先登陆后，再自助开通！")
         Else
@@ -85,11 +85,11 @@ Partial Public Class Form1
         Return True
     End Function
 
-    Private Sub shoudongkaitong_Click(sender As Object, e As EventArgs)
+    Private Sub shoudongkaitong_Click(sender As Object, e As EventArgs) Handles shoudongkaitong.Click
         Shell("rundll32 url.dll FileProtocolHandler tencent://message/?uin=100200300&site=草根抢注工具&menu=yes", 2)
     End Sub
 
-    Private Sub zhuce_Click(sender As Object, e As EventArgs)
+    Private Sub zhuce_Click(sender As Object, e As EventArgs) Handles zhuce.Click, denglu.Click
         zhudenglu(sender.name)
     End Sub
     Function tci(zhi As Integer)

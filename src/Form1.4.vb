@@ -190,7 +190,7 @@ Partial Public Class Form1
         Return cupxuliehao
 
     End Function
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles Button6.Click
         If InStr(tgljie3.Text, "http://") = 0 Then
             If MsgBoxResult.Ok = MsgBox("请先 快速注册/登陆？ ", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "注册/登陆") Then
                 TabControl2.SelectedIndex = 0
@@ -273,7 +273,7 @@ Partial Public Class Form1
         cxkg = 2
         Button1.Text = "查 询 备 案"
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         beian.jkcxshu = 0
         If Button1.Text = "查 询 备 案" Then
             If MsgBoxResult.Ok = MsgBox("确定查询?", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "是否查询") Then
@@ -307,7 +307,7 @@ Partial Public Class Form1
         Me.Invoke(kaishibian)
     End Sub
 
-    Private Sub DataGridView1_CellMouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+    Private Sub DataGridView1_CellMouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView1.CellMouseDown
 
 
         If e.RowIndex <> -1 Then Exit Sub

@@ -10,7 +10,7 @@ Partial Public Class Form1
 
 
 
-    Private Sub DataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub DataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
 
         ' Rows are read through CurrentCell rather than e.RowIndex, so these lines run even when a
         ' header is clicked.
@@ -56,10 +56,10 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub guanbi2_Click(sender As Object, e As EventArgs)
+    Private Sub guanbi2_Click(sender As Object, e As EventArgs) Handles guanbi2.Click
         GroupBox1.Visible = False
     End Sub
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles cookies.Click
         ' Join makes the UI thread wait until n has finished, so the form does not respond during
         ' that time.
         Dim td1 As New Threading.Thread(AddressOf n)
@@ -68,7 +68,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub fuzhisx_Click(sender As Object, e As EventArgs)
+    Private Sub fuzhisx_Click(sender As Object, e As EventArgs) Handles fuzhisx.Click
         ' The grid needs focus first so that the Ctrl+C keystroke copies its selected cells.
         DataGridView1.Focus()
         SendKeys.Send("^{C}")
@@ -225,7 +225,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub baymcji_Click(sender As Object, e As EventArgs)
+    Private Sub baymcji_Click(sender As Object, e As EventArgs) Handles baymcji.Click, weibaymcji.Click
 
 
         ' The filter text is cleaned here on the UI thread, before the worker thread starts

@@ -11,7 +11,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim jieguoarr() As String
         ' Index 0 is skipped, so the first line never reaches the rebuilt buffer. Every kept line
         ' is given a "|" and a trailing CRLF.
@@ -317,7 +317,7 @@ xiayigeshuju2:
             ' Once the worker has finished, this stops the timer, hides both wait images and
             ' re-enables the buttons.
             If Not runThread.IsAlive Then
-                dsgjtimer.Enabled = False
+                Timer1.Enabled = False
                 caijiymsj = "空值"
                 baymcji.Enabled = True
                 shaodeng1.Visible = False
@@ -328,7 +328,7 @@ xiayigeshuju2:
         ' This runs on every tick, including after "空值" is set just above.
         caijiymsj = ""
     End Sub
-    Private Sub sdtianjia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub sdtianjia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sdtianjia.Click
         txtishitxt.Visible = False
         DataGridView1.Rows.Clear()
         ' The CRLF appended here closes the last line. The length test below counts it, so "a.cn"
@@ -357,7 +357,7 @@ xiayigeshuju2:
 
     End Sub
 
-    Private Sub TxtFile1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub TxtFile1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles TxtFile1.DragDrop
         ' Only a single dropped file is handled. With more than one, nothing happens and the grid
         ' is kept.
         Dim files() As String = e.Data.GetData(DataFormats.FileDrop, False)
@@ -411,7 +411,7 @@ xiayigeshuju2:
 
     End Sub
 
-    Private Sub TxtFile1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub TxtFile1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles TxtFile1.DragEnter
         '拖放域名
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             ' DragDrop is raised only when the effect is not None.
@@ -421,7 +421,7 @@ xiayigeshuju2:
         End If
     End Sub
 
-    Private Sub TxtFile1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TxtFile1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtFile1.Click
         ' This clears only the hint text containing "一行". Once the user's own text is in the box,
         ' clicking keeps it.
         If InStr(TxtFile1.Text, "一行") Then

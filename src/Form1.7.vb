@@ -6,7 +6,7 @@ Partial Public Class Form1
 
     Private WithEvents myWebclient As WebClient
 
-    Private Sub Panel9_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Panel9_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel9.MouseMove, Panel10.MouseMove
         If sender.name = "Panel9" Then
             If Len(guolv4.Text) > 0 Then
                 If Not IsNumeric(guolv4.Text) Then
@@ -52,7 +52,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.Click
         guolv1.Text = "包含"
         guolv2.Text = ""
         guolv3.Text = "后缀"
@@ -60,7 +60,7 @@ Partial Public Class Form1
         guolv5.Text = ""
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim xh As Int32 = 0
         Dim j As Int32 = 0
         For j = 0 To DataGridView1.Rows.Count - 1
@@ -111,14 +111,14 @@ eee:
         MsgBox("完成！")
     End Sub
 
-    Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim i As Int32 = 0
         For i = 0 To DataGridView1.Rows.Count - 1
             DataGridView1.Rows(i).Visible = True
         Next
     End Sub
 
-    Private Sub daochu6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub daochu6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles daochu6.Click
         Dim a As String = ""
         Dim shuju As String
         Dim shuju1 As String = ""
@@ -168,7 +168,7 @@ eee:
         End If
     End Sub
 
-    Private Sub Label8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label8.Click
         If InStr(daochu.Text, "TXT") <> 0 Then
             If Dir("linshi.txt") <> "" Then
                 Dim wjz As String
@@ -188,11 +188,11 @@ eee:
         End If
     End Sub
 
-    Private Sub jtsc1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub jtsc1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles jtsc1.SelectedIndexChanged
         Label9.Text = ListBox1.Items(jtsc1.SelectedIndex)
     End Sub
 
-    Private Sub Label10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label10.Click
         guolv6.Text = "所有域名"
         guolv7.Text = "域名中包含"
         guolv9.Text = "后缀"
@@ -201,7 +201,7 @@ eee:
         guolv11.Text = ""
     End Sub
 
-    Private Sub jiaocheng1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub jiaocheng1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles jiaocheng1.MouseMove, jiaocheng2.MouseMove, jiaocheng3.MouseMove, jiaocheng4.MouseMove, jiaocheng5.MouseMove, jiaocheng6.MouseMove, jiaocheng7.MouseMove, jiaocheng8.MouseMove, jiaocheng9.MouseMove, jiaocheng10.MouseMove
         Select Case sender.name
             Case "jiaocheng1"
                 If jiaocheng.Top = jiaocheng1.Top - 2 Then Exit Sub
@@ -273,7 +273,7 @@ eee:
         End If
     End Sub
 
-    Private Sub myWebclient_DownloadProgressChanged(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs)
+    Private Sub myWebclient_DownloadProgressChanged(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs) Handles myWebclient.DownloadProgressChanged
         ProgressBar2.Maximum = e.TotalBytesToReceive
         ProgressBar2.Value = e.BytesReceived
         ReceiveBytes = e.BytesReceived
@@ -281,7 +281,7 @@ eee:
         Progress = e.ProgressPercentage
     End Sub
 
-    Private Sub gengxin3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub gengxin3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gengxin3.Click
         labegengxin.Text = "稍等！下载中.."
         TotalBytes = 0
         Dim fsxz As String = tci(14) & "talteza/rjht/update.exe"
@@ -291,7 +291,7 @@ eee:
         Timer3.Enabled = True
     End Sub
 
-    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
         Label11.Text = "大小:" & Math.Round(TotalBytes / 1024 / 1024, 2) & "M 进度:" & Progress & "% 速度:" & Math.Round((ReceiveBytes - LastReceiveBytes) / 1024, 2) & "kb/s"
         LastReceiveBytes = ReceiveBytes
         If Progress = 100 Then Timer3.Enabled = False
@@ -300,7 +300,7 @@ eee:
         End If
     End Sub
 
-    Private Sub myWebclient_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+    Private Sub myWebclient_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles myWebclient.DownloadFileCompleted
         Try
             If e.Cancelled Then Exit Sub
             Dim daxiao As String = "0"

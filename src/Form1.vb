@@ -361,5 +361,86 @@ Partial Public Class Form1
     Dim dsgj As Integer
     Dim wenzhi As String
     Dim zxian As String
+    '会员状态：由 zhudenglu 设置，kaishi 和 caijibeianym 读取
+    Dim Checkhy As String
+    Dim Checkhyt As String
+    Dim dlzhi As String
+    Dim kg As Integer
+    Dim Textbox As Integer
+
+    '过滤左右空格
+    Function guolvza(ByVal zhi As String) As String
+        Return zhi.Trim(" "c, ControlChars.Tab, ControlChars.Cr, ControlChars.Lf)
+    End Function
+
+    '不含汉字时返回 "wu"
+    Function hangziguolv(ByVal zhi As String) As String
+        For Each zi As Char In zhi
+            If zi >= ChrW(&H4E00) And zi <= ChrW(&H9FA5) Then Return "you"
+        Next
+        Return "wu"
+    End Function
+
+    Private Sub caijijuti(ByVal index As Object)
+        caijibeianym(index)
+    End Sub
+
+    ''' <summary>
+    ''' Explains the name part of a domain (before the first dot) from mc.txt (nouns) or spc.txt
+    ''' (shop words) beside the program, one "name|explanation" a line.
+    ''' </summary>
+    Function cx(ByVal yuming As String, ByVal zhonglei As String) As String
+        Dim lujin As String = IO.Path.Combine(Application.StartupPath, zhonglei & ".txt")
+        If IO.File.Exists(lujin) Then
+            For Each hang As String In IO.File.ReadAllLines(lujin, System.Text.Encoding.UTF8)
+                If InStr(hang, "|") And Split(hang, "|")(0) = Split(yuming, ".")(0) Then Return Split(hang, "|")(1)
+            Next
+        End If
+        Return "无解释"
+    End Function
+
+    '清空缓存：删除 zongyuming 下的域名列表
+    Private Sub n()
+        If IO.Directory.Exists("zongyuming") Then
+            For Each wenjian As String In IO.Directory.GetFiles("zongyuming")
+                IO.File.Delete(wenjian)
+            Next
+        End If
+    End Sub
+
+    '公告
+    Private Sub m(ByVal zhi As Object)
+        Label55.Text = zhi
+    End Sub
+
+    Sub rjgengxin(ByVal zhi As String)
+        banbentxt.Visible = False
+        labegengxin.Text = Split(zhi, "[更新]")(1)
+        ydwz2_Click(ydwz6, EventArgs.Empty)
+    End Sub
+
+    Sub huiyuankaitong()
+        ydwz2_Click(ydwz5, EventArgs.Empty)
+        Label50_Click(Label51, EventArgs.Empty)
+    End Sub
+
+    '会员页的标签：注册、登录、正式会员获取
+    Private Sub Label50_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Label50.Click, Label52.Click, Label51.Click
+        Select Case sender.name
+            Case "Label50"
+                TabControl2.SelectedIndex = 0
+                TextBox23.Top = GroupBox11.Top + 8
+            Case "Label52"
+                TabControl2.SelectedIndex = 1
+                TextBox23.Top = GroupBox10.Top + 8
+            Case "Label51"
+                TabControl2.SelectedIndex = 2
+                TextBox23.Top = GroupBox7.Top + 8
+        End Select
+    End Sub
+
+    Private Sub Label37_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Label37.Click
+        GroupBox6.Visible = True
+    End Sub
 
 End Class
