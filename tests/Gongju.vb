@@ -5,28 +5,43 @@ Imports System.Reflection
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Module Gongju
+    ' One STA thread runs every test body, as the program has one UI thread: Mono's WinForms keeps
+    ' the first UI thread's context for callbacks such as WebClient's.
+    Dim duilie As New Concurrent.BlockingCollection(Of Action)
+    Dim xiancheng As Threading.Thread
+
     ''' <summary>
-    ''' Runs body on its own STA thread in a fresh working folder, as the program runs.
+    ''' Runs body on the UI thread in a fresh working folder, as the program runs.
     ''' </summary>
     Sub sta(ByVal body As Action)
+        If xiancheng Is Nothing Then
+            xiancheng = New Threading.Thread(Sub()
+                                                 For Each gongzuo In duilie.GetConsumingEnumerable()
+                                                     gongzuo()
+                                                 Next
+                                             End Sub)
+            xiancheng.SetApartmentState(Threading.ApartmentState.STA)
+            xiancheng.IsBackground = True
+            xiancheng.Start()
+        End If
         Dim cuowu As Exception = Nothing
+        Dim wancheng As New Threading.ManualResetEventSlim()
         Dim mulu As String = IO.Path.Combine(IO.Path.GetTempPath(), "wa68-" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(mulu)
-        Dim t As New Threading.Thread(Sub()
-                                          Try
-                                              Environment.CurrentDirectory = mulu
-                                              body()
-                                          Catch ex As Exception
-                                              cuowu = ex
-                                          Finally
-                                              For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
-                                                  f.Dispose()
-                                              Next
-                                          End Try
-                                      End Sub)
-        t.SetApartmentState(Threading.ApartmentState.STA)
-        t.Start()
-        If Not t.Join(120000) Then Throw New TimeoutException("test hung")
+        duilie.Add(Sub()
+                       Try
+                           Environment.CurrentDirectory = mulu
+                           body()
+                       Catch ex As Exception
+                           cuowu = ex
+                       Finally
+                           For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
+                               f.Dispose()
+                           Next
+                           wancheng.Set()
+                       End Try
+                   End Sub)
+        If Not wancheng.Wait(120000) Then Throw New TimeoutException("test hung")
         If cuowu IsNot Nothing Then Throw New Exception(cuowu.Message, cuowu)
     End Sub
 
