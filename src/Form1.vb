@@ -390,7 +390,7 @@ Partial Public Class Form1
     ''' (shop words) beside the program, one "name|explanation" a line.
     ''' </summary>
     Function cx(ByVal yuming As String, ByVal zhonglei As String) As String
-        Dim lujin As String = IO.Path.Combine(Application.StartupPath, zhonglei & ".txt")
+        Dim lujin As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, zhonglei & ".txt")
         If IO.File.Exists(lujin) Then
             For Each hang As String In IO.File.ReadAllLines(lujin, System.Text.Encoding.UTF8)
                 If InStr(hang, "|") And Split(hang, "|")(0) = Split(yuming, ".")(0) Then Return Split(hang, "|")(1)
