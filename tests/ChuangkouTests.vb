@@ -6,11 +6,6 @@ Public Class ChuangkouTests
         Return f.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) r.Visible).Select(Function(r) CStr(r.Cells(0).Value)).ToList()
     End Function
 
-    Shared Sub tianjia(ByVal f As Form1, ByVal wenzi As String)
-        f.TxtFile1.Text = wenzi
-        jifa(f.sdtianjia, "Click")
-    End Sub
-
     <Fact>
     Sub ManualEntryCleansEachLineIntoARow()
         sta(Sub()

@@ -80,11 +80,6 @@ Public Class FuwuTests
             End Sub)
     End Sub
 
-    Shared Sub tianjia(ByVal f As Form1, ByVal yuming As String)
-        f.TxtFile1.Text = yuming
-        jifa(f.sdtianjia, "Click")
-    End Sub
-
     <Fact>
     Sub BatchQueryFillsFiledDomainsAndStopsAfterFiveRowsUnlicensed()
         sta(Sub()

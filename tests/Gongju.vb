@@ -65,6 +65,12 @@ Module Gongju
         kongjian.GetType().GetMethod("On" & shijian, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(kongjian, New Object() {e})
     End Sub
 
+    '手动输入域名，点 确定添加
+    Sub tianjia(ByVal f As WindowsApplication68.Form1, ByVal wenzi As String)
+        f.TxtFile1.Text = wenzi
+        jifa(f.sdtianjia, "Click")
+    End Sub
+
     Function shubiao() As MouseEventArgs
         Return New MouseEventArgs(MouseButtons.None, 0, 1, 1, 0)
     End Function
