@@ -11,8 +11,10 @@ Public Class Fuwuqi
         Dim duankou As Integer = New Uri(daili).Port
         Dim mulu As String = IO.Path.Combine(IO.Path.GetTempPath(), "wa68-fuwuqi-" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(mulu)
-        Dim qidong As New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Fuwuqi.exe") & """ " & duankou) With {.WorkingDirectory = mulu, .UseShellExecute = False}
+        Dim qidong As New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Fuwuqi.exe") & """ " & duankou) With {.WorkingDirectory = mulu, .UseShellExecute = False, .RedirectStandardOutput = True}
         jincheng = Process.Start(qidong)
+        ' its log is read and dropped, so that it holds no pipe of the test run
+        jincheng.BeginOutputReadLine()
         For i As Integer = 1 To 100
             Try
                 Using lianjie As New Net.Sockets.TcpClient("127.0.0.1", duankou)
