@@ -91,9 +91,9 @@ Module Fuwuqi
         Console.WriteLine(dizhi.Host & lujing)
         Select Case True
             Case lujing.EndsWith("/cgrj/denglv/gengxin.asp")
-                Dim shezhi As String = duqu("shezhi.txt")
-                If Trim(duqu("gengxin.txt")) <> "" Then shezhi &= "[更新]" & Trim(duqu("gengxin.txt")) & "[更新]"
-                Return wenben(shezhi)
+                Dim gengxin As String = Trim(duqu("gengxin.txt"))
+                If gengxin = "" Then Return wenben(duqu("shezhi.txt"))
+                Return wenben(duqu("shezhi.txt") & "[更新]" & gengxin & "[更新]")
             Case lujing.EndsWith("/cgrj/denglv/lianjie.asp")
                 SyncLock yonghu
                     If yonghu.ContainsKey(canshu("user")) Then Return wenben("cunzai")
