@@ -69,9 +69,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub fuzhisx_Click(sender As Object, e As EventArgs) Handles fuzhisx.Click
-        ' The grid needs focus first so that the Ctrl+C keystroke copies its selected cells.
-        DataGridView1.Focus()
-        SendKeys.Send("^{C}")
+        ' The grid's selected cells go on the clipboard as its own Ctrl+C puts them. With none
+        ' selected nothing is copied.
+        Dim xuanzhong As DataObject = DataGridView1.GetClipboardContent()
+        If xuanzhong IsNot Nothing Then Clipboard.SetDataObject(xuanzhong)
     End Sub
 
 

@@ -337,7 +337,7 @@ xiayigeshuju2:
         If InStr(svd, ".") And Len(svd) > 5 Then
             Dim v1() As String
             Dim v2 As String
-            v1 = Split(svd, vbCrLf)
+            v1 = Split(svd, vbLf)
             ' Lines without a dot are dropped without a message.
             For i = 0 To UBound(v1)
                 If InStr(v1(i), ".") > 0 Then '含有.的直接加入

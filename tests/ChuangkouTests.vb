@@ -18,6 +18,9 @@ Public Class ChuangkouTests
                 tianjia(f, "www.Shili.COM" & vbCrLf & vbCrLf & "http://geren.net/ " & vbCrLf & "  qiche.com" & vbCrLf & "meiyoudian")
                 Assert.Equal({"shili.com", "geren.net", "qiche.com"}, hang(f))
                 Assert.Equal("域名【3】", f.DataGridView1.Columns(0).HeaderText)
+                ' typed lines end with a bare LF under Mono
+                tianjia(f, "www.Shili.com" & vbLf & "http://geren.net" & vbLf & "weizhi.com")
+                Assert.Equal({"shili.com", "geren.net", "weizhi.com"}, hang(f))
                 jifa(f.TxtFile1, "Click")
                 Assert.NotEqual("", f.TxtFile1.Text)
                 Assert.Equal({"请输入正确的域名！"}, dahua(DialogResult.OK, Sub() tianjia(f, "meiyou")))
@@ -134,6 +137,22 @@ Public Class ChuangkouTests
     End Sub
 
     <Fact>
+    Sub CopySelectedPutsTheSelectedDomainsOnTheClipboard()
+        sta(Sub()
+                Dim f = chuangkou()
+                tianjia(f, "shili.com" & vbCrLf & "qiche.com" & vbCrLf & "geren.net")
+                Clipboard.SetText("jiu")
+                f.DataGridView1.ClearSelection()
+                jifa(f.fuzhisx, "Click")
+                Assert.Equal("jiu", Clipboard.GetText())
+                f.DataGridView1.Item(0, 1).Selected = True
+                f.DataGridView1.Item(0, 2).Selected = True
+                jifa(f.fuzhisx, "Click")
+                Assert.Equal("qiche.com" & vbLf & "geren.net", Replace(Clipboard.GetText(), vbCr, ""))
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub GridClickExplainsTheNameAndKeepsDetailsForMembers()
         sta(Sub()
                 Dim f = chuangkou()
@@ -196,6 +215,16 @@ Public Class ChuangkouTests
                 f.guolv2.Text = "ab" : f.guolv3.Text = ".com" : f.guolv4.Text = "3" : f.guolv5.Text = "8" : f.guolv1.Text = "开头"
                 jifa(f.Label5, "Click")
                 Assert.Equal({"包含", "", "后缀", "", ""}, {f.guolv1.Text, f.guolv2.Text, f.guolv3.Text, f.guolv4.Text, f.guolv5.Text})
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub ManualMembershipHandsTheQQAddressToRundll32()
+        sta(Sub()
+                Dim f = chuangkou()
+                jifa(f.shoudongkaitong, "Click")
+                Assert.True(deng(Function() IO.File.Exists("rundll32.txt") AndAlso InStr(IO.File.ReadAllText("rundll32.txt"), vbLf) > 0))
+                Assert.StartsWith("tencent://message/?uin=100200300&", IO.File.ReadAllText("rundll32.txt"))
             End Sub)
     End Sub
 
