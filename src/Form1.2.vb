@@ -337,12 +337,13 @@ Partial Public Class Form1
     ''' <summary>
     ''' Shared click handler for the menu labels and for guanbi and zuixiao. It clears every
     ''' underline and highlight, then marks the sender. sender.name is resolved late-bound, so every
-    ''' sender must expose a Name. Because it also runs for guanbi and zuixiao, those clicks clear
-    ''' the page highlight and store their own name.
+    ''' sender must expose a Name. guanbi and zuixiao skip the clearing, so the page's highlight and
+    ''' name stay.
     ''' </summary>
     Private Sub ydwz2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ydwz1.Click, ydwz2.Click, ydwz3.Click, ydwz4.Click, ydwz5.Click, ydwz6.Click, guanbi.Click, zuixiao.Click
 
         GroupBox1.Visible = False
+        If sender.name = "guanbi" Or sender.name = "zuixiao" Then GoTo chuangkouanniu
         yidongkongzhi = sender.name
         yidong1.Visible = False
         ydwz1.ForeColor = Color.Black
@@ -365,6 +366,7 @@ Partial Public Class Form1
         ydwz6.ForeColor = Color.Black
 
         ' ydwzN selects zhuTab page N-1, so zhuTab needs at least six pages.
+chuangkouanniu:
         Select Case sender.name
             Case "ydwz1"
                 zhuTab.SelectedIndex = 0

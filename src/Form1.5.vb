@@ -13,7 +13,8 @@ Partial Public Class Form1
     Private Sub DataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
 
         ' Rows are read through CurrentCell rather than e.RowIndex, so these lines run even when a
-        ' header is clicked.
+        ' header is clicked; with no current cell (an empty grid) there is nothing to explain.
+        If DataGridView1.CurrentCell Is Nothing Then Exit Sub
         mcjs.Text = DataGridView1.Item(0, DataGridView1.CurrentCell.RowIndex).Value.ToString & " 名词解释："
 
         hangyitxt.Text = cx(guolvza(DataGridView1.Item(0, DataGridView1.CurrentCell.RowIndex).Value.ToString), "mc")
@@ -149,7 +150,7 @@ Partial Public Class Form1
 
         If wei1.Checked = True Then yitiaojian = "weipr"
         If wei2.Checked = True Then yitiaojian = "beianqz" : n1 = ""
-        If wei3.Checked = True Then yitiaojian = "weiwl"
+        If wei3.Checked = True Then yitiaojian = "weifl"
         If wei4.Checked = True Then yitiaojian = "weisl"
         If wei5.Checked = True Then yitiaojian = "weipy"
         If wei6.Checked = True Then yitiaojian = "weisz"

@@ -42,7 +42,7 @@ Partial Public Class Form1
         If caijiymshu = 1 Then '如果为1采集域名
             If InStr(caijiymsj, vbCrLf) Then '精准界面
                 jieguoarr = Split(caijiymsj, vbCrLf)
-                For cjjgi = 1 To UBound(jieguoarr)
+                For cjjgi = 0 To UBound(jieguoarr)
                     If InStr(jieguoarr(cjjgi), ".") = 0 Then
                         '处理不含【.】
                         '带有…… 长度处理
@@ -343,7 +343,7 @@ xiayigeshuju2:
                 If InStr(v1(i), ".") > 0 Then '含有.的直接加入
                     v2 = LCase(guolvza(v1(i))) '转小写
                     v2 = Replace(Replace(LCase(v2), "/", ""), ":", "")
-                    If Mid(v2, 1, 5) = "http" Then v2 = Replace(v2, "http", "")
+                    If Mid(v2, 1, 5) = "https" Then v2 = Replace(v2, "https", "")
                     If Mid(v2, 1, 4) = "www." Then v2 = Replace(v2, "www.", "")
                     ' Six cells: the domain and five placeholders.
                     DataGridView1.Rows.Add(Split(v2 + ",..,..,...,..,..", ","))
@@ -371,7 +371,7 @@ xiayigeshuju2:
         ' This is a substring test on the lowercased path, so "list.txt.bak" also passes.
         If InStr(LCase(files(0)), ".txt") Then
             Dim sr As FileStream
-            sr = New FileStream(files(0), FileMode.Open)
+            sr = New FileStream(files(0), FileMode.Open, FileAccess.Read)
 
             Dim xm1 As StreamReader
             xm1 = New StreamReader(sr)

@@ -274,14 +274,19 @@ eee:
     End Sub
 
     Private Sub myWebclient_DownloadProgressChanged(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs) Handles myWebclient.DownloadProgressChanged
-        ProgressBar2.Maximum = e.TotalBytesToReceive
-        ProgressBar2.Value = e.BytesReceived
+        ' With no length from the server the total is -1, and the bar is left as it is.
+        If e.TotalBytesToReceive > 0 Then
+            ProgressBar2.Maximum = e.TotalBytesToReceive
+            ProgressBar2.Value = e.BytesReceived
+        End If
         ReceiveBytes = e.BytesReceived
         TotalBytes = e.TotalBytesToReceive
         Progress = e.ProgressPercentage
     End Sub
 
     Private Sub gengxin3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gengxin3.Click
+        ' A download under way is not started again into the same file.
+        If myWebclient IsNot Nothing AndAlso myWebclient.IsBusy Then Exit Sub
         labegengxin.Text = "稍等！下载中.."
         TotalBytes = 0
         Dim fsxz As String = tci(14) & "talteza/rjht/update.exe"
@@ -303,6 +308,8 @@ eee:
     Private Sub myWebclient_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles myWebclient.DownloadFileCompleted
         Try
             If e.Cancelled Then Exit Sub
+            ' A failed download, however much of it arrived, goes to the failure message below.
+            If e.Error IsNot Nothing Then Throw e.Error
             Dim daxiao As String = "0"
             If Not Dir("update.exe") = "" Then
 

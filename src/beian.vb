@@ -329,7 +329,6 @@ Module beian
         zhi = Replace(zhi, "hhE", "HhY")
         zhi = Replace(zhi, "hH", "Hh")
         zhi = Replace(zhi, "h", "HH")
-        zhi = Replace(zhi, "d", "DD")
         zhi = Replace(zhi, "dD3", "d3D")
         zhi = Replace(zhi, "dD3", "D3d")
         zhi = Replace(zhi, "dd3", "d3d")
@@ -340,6 +339,7 @@ Module beian
         zhi = Replace(zhi, "ddd3", "ddD3D")
         zhi = Replace(zhi, "ND", "34D")
         zhi = Replace(zhi, "Nd", "34d")
+        zhi = Replace(zhi, "d", "DD")
         ' Multi-character digit tokens must be replaced before the single letters A-J. Otherwise
         ' their letters, such as the D in "9D3", would already have become digits.
         zhi = Replace(zhi, "9D3", "9")
@@ -635,6 +635,8 @@ LBLNEXT:
             If InStr(ls, "PMCR") Then zh = "PMCR"
             If InStr(ls, "5e4fR") Then zh = "5e4fR"
             jgx = Split(ls, zh)
+            ' Only the end marker "7e4" and no start marker: there is no filing number to read.
+            If UBound(jgx) = 0 Then Return "(无结果)..,.."
             xh = Split(jgx(1), "7e4")
             zhu = fanbianyi(xh(0))
             ' A filing number longer than 15 characters or lacking a hyphen is reported as "未知".

@@ -19,8 +19,8 @@ Public Class ChuangkouTests
                 Assert.Equal({"shili.com", "geren.net", "qiche.com"}, hang(f))
                 Assert.Equal("域名【3】", f.DataGridView1.Columns(0).HeaderText)
                 ' typed lines end with a bare LF under Mono
-                tianjia(f, "www.Shili.com" & vbLf & "http://geren.net" & vbLf & "weizhi.com")
-                Assert.Equal({"shili.com", "geren.net", "weizhi.com"}, hang(f))
+                tianjia(f, "www.Shili.com" & vbLf & "http://geren.net" & vbLf & "weizhi.com" & vbLf & "https://anquan.cn")
+                Assert.Equal({"shili.com", "geren.net", "weizhi.com", "anquan.cn"}, hang(f))
                 jifa(f.TxtFile1, "Click")
                 Assert.NotEqual("", f.TxtFile1.Text)
                 Assert.Equal({"请输入正确的域名！"}, dahua(DialogResult.OK, Sub() tianjia(f, "meiyou")))
@@ -42,7 +42,10 @@ Public Class ChuangkouTests
                 Dim f = chuangkou()
                 IO.File.WriteAllText("list.txt", "www.qiche.com" & vbCrLf & "meiyoudian" & vbCrLf & "lvyou.cn" & vbCrLf)
                 IO.File.WriteAllText("list.doc", "qiche.com")
-                tuofang(f, IO.Path.GetFullPath("list.txt"))
+                ' a file that another program holds open for reading
+                Using zhanyong As New IO.FileStream("list.txt", IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.Read)
+                    tuofang(f, IO.Path.GetFullPath("list.txt"))
+                End Using
                 Assert.Equal({"qiche.com", "lvyou.cn"}, hang(f))
                 tuofang(f, IO.Path.GetFullPath("list.txt"), IO.Path.GetFullPath("list.doc"))
                 Assert.Equal(2, f.DataGridView1.Rows.Count)

@@ -131,6 +131,8 @@ Public Class FuwuTests
         Assert.Equal("(企业)浙icp证20231234号-3,20231234-3", beian.bacx("shangcheng.cn"))
         Assert.Equal("(政府)川icp备30303030号-4,30303030-4", beian.bacx("zhengfu.org"))
         Assert.Equal("(无结果)..,..", beian.bacx("weizhi.com"))
+        ' a number whose encoded form holds "d3"
+        Assert.Equal("43-1", beian.fanbianyi(beian.zshu("43-1")))
     End Sub
 
     <Fact>
@@ -138,13 +140,13 @@ Public Class FuwuTests
         sta(Sub()
                 Dim f = chuangkou()
                 f.yi4.Checked = True
-                Dim caiji = Sub()
+                Dim caiji = Sub(anniu As Button)
                                 Assert.Equal({"您是临时会员，不能获取到完整的域名信息，请升级到正式会员! "}, dahua(DialogResult.OK, Sub()
-                                                                                                           jifa(f.baymcji, "Click")
+                                                                                                           jifa(anniu, "Click")
                                                                                                            Assert.True(deng(Function() f.baymcji.Enabled))
                                                                                                        End Sub))
                             End Sub
-                caiji()
+                caiji(f.baymcji)
                 Assert.Equal(5, f.DataGridView1.Rows.Count)
                 Assert.Equal("qiche.com", f.DataGridView1.Item(0, 0).Value)
                 Assert.Equal("1200", f.DataGridView1.Item(5, 0).Value)
@@ -158,11 +160,20 @@ Public Class FuwuTests
                 f.guolv4.Text = "5"
                 f.guolv5.Text = "7"
                 f.guolv3.Text = "com"
-                caiji()
+                caiji(f.baymcji)
                 Dim liebiao = f.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value).ToList()
                 Assert.Equal({"huancun.com", "abc123.com"}, liebiao)
                 jifa(f.cookies, "Click")
                 Assert.Empty(IO.Directory.GetFiles("zongyuming"))
+                ' 全部备案域名 lists bare names, the first of them too
+                f.guolv3.Text = "" : f.guolv4.Text = "" : f.guolv5.Text = ""
+                f.yi7.Checked = True
+                caiji(f.baymcji)
+                Assert.Equal(5, f.DataGridView1.Rows.Count)
+                Assert.Equal("qiche.com", f.DataGridView1.Item(0, 0).Value)
+                f.wei3.Checked = True
+                caiji(f.weibaymcji)
+                Assert.Single(IO.Directory.GetFiles("zongyuming", "*ybweifl.txt"))
             End Sub)
     End Sub
 
