@@ -308,8 +308,6 @@ eee:
     Private Sub myWebclient_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles myWebclient.DownloadFileCompleted
         Try
             If e.Cancelled Then Exit Sub
-            ' A failed download, however much of it arrived, goes to the failure message below.
-            If e.Error IsNot Nothing Then Throw e.Error
             Dim daxiao As String = "0"
             If Not Dir("update.exe") = "" Then
 
@@ -321,6 +319,8 @@ eee:
             Else
                 Exit Sub
             End If
+            ' A download that failed, however much of it arrived, is taken as a failed download.
+            If e.Error IsNot Nothing Then daxiao = "0"
             If Val(daxiao) > 100 Then
                 If MessageBox.Show("下载完成，确定更新？", "", MessageBoxButtons.YesNo) = DialogResult.Yes Then
                     Shell("update.exe")
