@@ -381,7 +381,7 @@ xiayigeshuju2:
             xm1.Close()
             sr.Close()
 
-            Symrxx = Replace(Replace(Replace(LCase(Symrxx), "www.", ""), "http://", ""), " ", "") '组合域名文本
+            Symrxx = Replace(Replace(Replace(Replace(LCase(Symrxx), "www.", ""), "http://", ""), "https://", ""), " ", "") '组合域名文本
 
             Dim wen1() As String
             ' Lines are split on CRLF only. A file that uses bare LF line endings becomes a single

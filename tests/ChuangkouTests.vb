@@ -40,15 +40,15 @@ Public Class ChuangkouTests
     Sub DroppingATxtFileAddsOneRowPerLineWithADot()
         sta(Sub()
                 Dim f = chuangkou()
-                IO.File.WriteAllText("list.txt", "www.qiche.com" & vbCrLf & "meiyoudian" & vbCrLf & "lvyou.cn" & vbCrLf)
+                IO.File.WriteAllText("list.txt", "www.qiche.com" & vbCrLf & "meiyoudian" & vbCrLf & "lvyou.cn" & vbCrLf & "https://anquan.cn" & vbCrLf)
                 IO.File.WriteAllText("list.doc", "qiche.com")
                 ' a file that another program holds open for reading
                 Using zhanyong As New IO.FileStream("list.txt", IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.Read)
                     tuofang(f, IO.Path.GetFullPath("list.txt"))
                 End Using
-                Assert.Equal({"qiche.com", "lvyou.cn"}, hang(f))
+                Assert.Equal({"qiche.com", "lvyou.cn", "anquan.cn"}, hang(f))
                 tuofang(f, IO.Path.GetFullPath("list.txt"), IO.Path.GetFullPath("list.doc"))
-                Assert.Equal(2, f.DataGridView1.Rows.Count)
+                Assert.Equal(3, f.DataGridView1.Rows.Count)
                 Assert.Equal({"只支持【.TXT】文件"}, dahua(DialogResult.OK, Sub() tuofang(f, IO.Path.GetFullPath("list.doc"))))
                 Dim e As New DragEventArgs(New DataObject(DataFormats.Text, "x"), 0, 0, 0, DragDropEffects.All, DragDropEffects.Move)
                 jifa(f.TxtFile1, "DragEnter", e)
