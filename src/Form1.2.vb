@@ -1,5 +1,3 @@
-Imports WindowsApplication68.JssEvil
-Imports WindowsApplication68.Form1.PRODUCT_FLAGS
 Imports System.Management
 Imports System.Web
 
