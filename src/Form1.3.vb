@@ -39,7 +39,7 @@ Partial Public Class Form1
             beian.beianjka = beian.jiekouguolv(Split(huoqutext, "[备案查询接口a]")(1))
         End If
         If InStr(huoqutext, "[ggao]") Then
-            Dim zhixgm As New System.Threading.Thread(AddressOf m)
+            Dim zhixgm As New System.Threading.Thread(AddressOf xianshigonggao)
             zhixgm.Start(Split(huoqutext, "[ggao]")(1))
         End If
     End Sub

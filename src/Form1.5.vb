@@ -60,10 +60,10 @@ Partial Public Class Form1
     Private Sub guanbi2_Click(sender As Object, e As EventArgs) Handles guanbi2.Click
         GroupBox1.Visible = False
     End Sub
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles cookies.Click
-        ' Join makes the UI thread wait until n has finished, so the form does not respond during
-        ' that time.
-        Dim td1 As New Threading.Thread(AddressOf n)
+    Private Sub cookies_Click(sender As Object, e As EventArgs) Handles cookies.Click
+        ' Join makes the UI thread wait until qingkonghuancun has finished, so the form does not
+        ' respond during that time.
+        Dim td1 As New Threading.Thread(AddressOf qingkonghuancun)
         td1.Start()
         td1.Join()
 

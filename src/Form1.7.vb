@@ -111,7 +111,7 @@ eee:
         MsgBox("完成！")
     End Sub
 
-    Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim i As Int32 = 0
         For i = 0 To DataGridView1.Rows.Count - 1
             DataGridView1.Rows(i).Visible = True

@@ -400,7 +400,7 @@ Partial Public Class Form1
     End Function
 
     '清空缓存：删除 zongyuming 下的域名列表
-    Private Sub n()
+    Private Sub qingkonghuancun()
         If IO.Directory.Exists("zongyuming") Then
             For Each wenjian As String In IO.Directory.GetFiles("zongyuming")
                 IO.File.Delete(wenjian)
@@ -409,7 +409,7 @@ Partial Public Class Form1
     End Sub
 
     '公告
-    Private Sub m(ByVal zhi As Object)
+    Private Sub xianshigonggao(ByVal zhi As Object)
         Label55.Text = zhi
     End Sub
 
