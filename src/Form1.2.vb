@@ -12,7 +12,7 @@ Partial Public Class Form1
         ' per item, so with five items, items 3 and 4 get yesterday and the day before. Each
         ' ListBox line says that day's .com domains start being deleted at 2 a.m. on the following
         ' day.
-        For d As Integer = 0 To jtsc1.Items.Count - 1 Step +1
+        For d As Integer = 0 To jtsc1.Items.Count - 1
 
             If d < 3 Then
                 ListBox1.Items.Add(Format(DateTime.Now.AddDays(d), "M.d日") + "下载的com域名" + Format(DateTime.Now.AddDays(d + 1), "MM.d") + "凌晨2点开始删除")
@@ -53,9 +53,9 @@ Partial Public Class Form1
 
         ReleaseCapture()
         ' ReleaseCapture must run first because the control took mouse capture on button-down.
-        ' With capture released, sending WM_NCLBUTTONDOWN with hit-test 2 (HTCAPTION) makes
+        ' With capture released, sending WM_NCLBUTTONDOWN with hit-test HTCAPTION makes
         ' Windows run its title-bar drag, which is how the borderless window moves.
-        SendMessage(Me.Handle.ToInt64(), WM_NCLBUTTONDOWN, 2, 0)
+        SendMessage(Me.Handle.ToInt64(), WM_NCLBUTTONDOWN, HTCAPTION, 0)
     End Sub
 
     Sub kongjiandaxiao()
@@ -403,9 +403,8 @@ chuangkouanniu:
                 ydwz6.ForeColor = Me.BackColor
 
             Case "guanbi"
-                Dim aw As Boolean = (MsgBoxResult.Ok = MsgBox("确定关闭软件？ ", MsgBoxStyle.Question + MsgBoxStyle.OkCancel, "软件关闭"))
                 ' Only OK disposes the form; Cancel leaves the window open.
-                If aw = True Then
+                If MsgBoxResult.Ok = MsgBox("确定关闭软件？ ", MsgBoxStyle.Question + MsgBoxStyle.OkCancel, "软件关闭") Then
                     Me.Dispose()
                 End If
 
