@@ -16,9 +16,7 @@ Partial Public Class Form1
         ' Index 0 is skipped, so the first line never reaches the rebuilt buffer. Every kept line
         ' is given a "|" and a trailing CRLF.
         If InStr(caijiymsj, vbCrLf) Then
-            Dim hunhegas As String
             Dim hunhegad As String
-            hunhegas = ""
             hunhegad = ""
             jieguoarr = Split(caijiymsj, vbCrLf)
             For cjjgi = 1 To UBound(jieguoarr)
@@ -28,15 +26,11 @@ Partial Public Class Form1
                 hunhegad = hunhegad & jieguoarr(cjjgi) & vbCrLf '设置总域名集合
             Next
             caijiymsj = hunhegad
-            hunhegad = ""
         End If
-        Dim jieguoarr2() As String
         Dim qian As String
         Dim hou As String
-        Dim ll1 As Integer
         Dim www11 As String
         Dim jiyt As String
-        Dim sg As Integer
 
         ' Only the lines kept above are read here. Lines without a dot are ignored.
         If caijiymshu = 1 Then '如果为1采集域名
@@ -47,26 +41,12 @@ Partial Public Class Form1
                         '处理不含【.】
                         '带有…… 长度处理
                     Else
-                        ll1 = 0
-                        If InStr(jieguoarr(cjjgi), ".") Then
-                            If InStr(jieguoarr(cjjgi), "...") Then
-                                jieguoarr2 = Split(Replace(jieguoarr(cjjgi), "...", ""), ".")
-                                ll1 = Len(Trim(jieguoarr2(0))) + 3
-                            Else
-                                jieguoarr2 = Split(jieguoarr(cjjgi), ".")
-                                ll1 = Len(Trim(jieguoarr2(0)))
-                            End If
-                        Else
-                            ll1 = Len(Trim(jieguoarr(cjjgi)))
-                        End If
                         www11 = guolvza(Replace(jieguoarr(cjjgi), "|", "")) '调用函数过滤左右空格、居然代码
-                        sg = 0
                         If Not InStr(www11, ".") = 0 Then
                             ' The name part is the text before the first dot. The suffix keeps the
                             ' dot and everything after it, so "abc.com.cn" gives "abc" and
                             ' ".com.cn".
                             qian = Split(www11, ".")(0)
-                            hou = Split(www11, ".")(1)
                             hou = Mid(www11, Len(qian) + 1, Len(www11))
                             ' Val of non-numeric text is 0. A minimum of 0 lets every name
                             ' through.
@@ -135,7 +115,6 @@ xiayigeshuju:
             Dim wjgyz() As String
 
             Dim k1 As Integer
-            Dim s1 As Integer
             ' Unlike the first pass, this loop starts at index 0.
             jieguoarr = Split(caijiymsj, vbCrLf)
             huoqustr = ""
@@ -179,18 +158,6 @@ xiayigeshuju:
                             wjgyz(9) = Replace(svd2(k1), "alexa", "")
                         End If
                     Next
-                    s1 = 0
-                    If InStr(jieguoarr(cjjgi), ".") Then
-                        If InStr(jieguoarr(cjjgi), "...") Then
-                            jieguoarr2 = Split(Replace(jieguoarr(cjjgi), "...", ""), ".")
-                            s1 = Len(Trim(jieguoarr2(0))) + 3
-                        Else
-                            jieguoarr2 = Split(jieguoarr(cjjgi), ".")
-                            s1 = Len(Trim(jieguoarr2(0)))
-                        End If
-                    Else
-                        s1 = Len(Trim(jieguoarr(cjjgi)))
-                    End If
                     ' These are separate Ifs, so if several options were checked, the last one in
                     ' this order would win. With none checked, column 5 gets an empty value and an
                     ' empty header.
@@ -251,11 +218,9 @@ xiayigeshuju:
                         jiyt = ""
                     End If
 
-                    Dim t2 As Integer
                     Dim qian1 As String
                     Dim hou1 As String
 
-                    t2 = 0
                     If Not InStr(svd2(0), ".") = 0 Then
 
                         qian1 = Split(svd2(0), ".")(0)
@@ -375,9 +340,8 @@ xiayigeshuju2:
 
             Dim xm1 As StreamReader
             xm1 = New StreamReader(sr)
-            Dim Symrxx As String = ""
             ' StreamReader reads UTF-8 unless the file starts with a byte order mark.
-            Symrxx = xm1.ReadToEnd.ToString
+            Dim Symrxx As String = xm1.ReadToEnd
             xm1.Close()
             sr.Close()
 
@@ -389,16 +353,6 @@ xiayigeshuju2:
             wen1 = Split(Symrxx, vbCrLf)
             For i = 0 To UBound(wen1)
                 If InStr(wen1(i), ".") > 0 Then
-                    Dim ll1 As Integer
-                    ll1 = 0
-                    If InStr(wen1(i), ".") Then
-                        Dim kk() As String
-                        kk = Split(wen1(i), ".")
-                        ll1 = Len(Trim(kk(0)))
-                    Else
-                        ll1 = Len(Trim(wen1(i)))
-                    End If
-                    Dim Item1 As New ListViewItem
                     ' The text is added as it stands, with no per-line trimming as in manual
                     ' entry.
                     DataGridView1.Rows.Add(Split(wen1(i) + ",..,..,...,...,..", ","))
