@@ -168,7 +168,7 @@ Partial Public Class Form1
         If System.IO.File.Exists(weizhi) Then
             Dim filestream As New System.IO.FileStream(weizhi, IO.FileMode.Open)
             Dim streamreader As New System.IO.StreamReader(filestream, System.Text.Encoding.Default)
-            neirong = streamreader.ReadToEnd.ToString()
+            neirong = streamreader.ReadToEnd
             streamreader.Close()
             filestream.Close()
         End If

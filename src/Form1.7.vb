@@ -66,10 +66,8 @@ Partial Public Class Form1
         For j = 0 To DataGridView1.Rows.Count - 1
             Dim shijidz As String = guolvza(DataGridView1.Item(0, j).Value.ToString)
             If InStr(shijidz, ".") = 0 Then GoTo ee
-            Dim ss As Int32 = 0
             Dim dmqz As String = Split(shijidz, ".")(0)
-            Dim dmhz As String = Split(shijidz, ".")(1)
-            dmhz = Mid(shijidz, Len(dmqz) + 1, Len(shijidz))
+            Dim dmhz As String = Mid(shijidz, Len(dmqz) + 1, Len(shijidz))
             If InStr(guolv6.Text, "有备案") <> 0 Then
                 If Len(guolvza(DataGridView1.Item(2, j).Value.ToString)) < 5 Then GoTo ee
             End If
@@ -119,7 +117,6 @@ eee:
     End Sub
 
     Private Sub daochu6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles daochu6.Click
-        Dim a As String = ""
         Dim shuju As String
         Dim shuju1 As String = ""
         shuju = ""
@@ -171,17 +168,13 @@ eee:
     Private Sub Label8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label8.Click
         If InStr(daochu.Text, "TXT") <> 0 Then
             If Dir("linshi.txt") <> "" Then
-                Dim wjz As String
-                wjz = "linshi.txt"
-                Process.Start(wjz)
+                Process.Start("linshi.txt")
             Else
                 MsgBox("请先导出，再查看！")
             End If
         ElseIf InStr(daochu.Text, "报表") <> 0 Then
             If Dir("linshi.csv") <> "" Then
-                Dim wjz As String
-                wjz = "linshi.csv"
-                Process.Start(wjz)
+                Process.Start("linshi.csv")
             Else
                 MsgBox("请先导出，再查看！")
             End If
@@ -315,7 +308,6 @@ eee:
                 If myFile.Exists Then
                     daxiao = CInt(myFile.Length)
                 End If
-                myFile = Nothing
             Else
                 Exit Sub
             End If
