@@ -65,45 +65,45 @@ Partial Public Class Form1
         Dim j As Int32 = 0
         For j = 0 To DataGridView1.Rows.Count - 1
             Dim shijidz As String = guolvza(DataGridView1.Item(0, j).Value.ToString)
-            If InStr(shijidz, ".") = 0 Then GoTo ee
+            If InStr(shijidz, ".") = 0 Then GoTo yincang
             Dim dmqz As String = Split(shijidz, ".")(0)
             Dim dmhz As String = Mid(shijidz, Len(dmqz) + 1, Len(shijidz))
             If InStr(guolv6.Text, "有备案") <> 0 Then
-                If Len(guolvza(DataGridView1.Item(2, j).Value.ToString)) < 5 Then GoTo ee
+                If Len(guolvza(DataGridView1.Item(2, j).Value.ToString)) < 5 Then GoTo yincang
             End If
             If InStr(guolv6.Text, "无备案") <> 0 Then
-                If Len(guolvza(DataGridView1.Item(2, j).Value.ToString)) > 5 Then GoTo ee
+                If Len(guolvza(DataGridView1.Item(2, j).Value.ToString)) > 5 Then GoTo yincang
             End If
             If Len(guolv10.Text) > 0 Then
-                If Len(dmqz) < Val(guolv10.Text) Then GoTo ee
+                If Len(dmqz) < Val(guolv10.Text) Then GoTo yincang
             End If
             If Len(guolv11.Text) > 0 Then
-                If Len(dmqz) > Val(guolv11.Text) Then GoTo ee
+                If Len(dmqz) > Val(guolv11.Text) Then GoTo yincang
             End If
             If Len(guolv9.Text) > 0 And InStr(guolv9.Text, "后缀") = 0 Then
                 If InStr(guolv9.Text, ".") = 0 Or Not Strings.Left(guolv9.Text, 1) = "." Then
                     guolv9.Text = "." & guolvza(guolv9.Text)
                 End If
                 If InStr(guolv9.Text, ".") <> 0 Then
-                    If dmhz <> guolvza(guolv9.Text) Then GoTo ee
+                    If dmhz <> guolvza(guolv9.Text) Then GoTo yincang
                 End If
             End If
             If Len(Trim(guolv8.Text)) > 0 Then
                 If InStr(guolv7.Text, "不包含") <> 0 Then
-                    If InStr(dmqz, guolv8.Text) <> 0 Then GoTo ee
+                    If InStr(dmqz, guolv8.Text) <> 0 Then GoTo yincang
                 ElseIf InStr(guolv7.Text, "开头") <> 0 Then
-                    If Not Mid(dmqz, 1, Len(guolv8.Text)) = guolv8.Text Then GoTo ee
+                    If Not Mid(dmqz, 1, Len(guolv8.Text)) = guolv8.Text Then GoTo yincang
                 ElseIf InStr(guolv7.Text, "结尾") <> 0 Then
-                    If Not Strings.Right(dmqz, Len(guolv8.Text)) = guolv8.Text Then GoTo ee
+                    If Not Strings.Right(dmqz, Len(guolv8.Text)) = guolv8.Text Then GoTo yincang
                 ElseIf InStr(guolv7.Text, "包含") <> 0 Then
-                    If InStr(dmqz, guolv8.Text) = 0 Then GoTo ee
+                    If InStr(dmqz, guolv8.Text) = 0 Then GoTo yincang
                 End If
             End If
             xh = xh + 1
-            GoTo eee
-ee:
+            GoTo xiayigeshuju
+yincang:
             DataGridView1.Rows(j).Visible = False
-eee:
+xiayigeshuju:
         Next
         DataGridView1.Columns(0).HeaderText = "域名【" & xh & "】"
         MsgBox("完成！")
