@@ -63,7 +63,6 @@ Module beian
     ''' </summary>
     Function zshu(ByVal zhii)
         Dim zhi As String
-        Dim k, j As Integer
         Dim y
         zhi = ""
         ' Each position emits through the first rule that fires, with y marking that a token was
@@ -118,147 +117,111 @@ Module beian
             If y = 0 Then
                 If Mid(Trim(zhii), i, 1) = "a" Then
                     zhi = zhi + "v"
-                    j = j + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "b" Then
                     zhi = zhi + "w"
-                    j = j + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "c" Then
                     zhi = zhi + "6D3"
-                    j = j + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "d" Then
                     zhi = zhi + "y"
-                    j = j + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "e" Then
                     zhi = zhi + "z"
-                    j = j + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "f" Then
                     zhi = zhi + "g"
-                    j = j + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "g" Then
                     zhi = zhi + "GH"
-                    j = j + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "h" Then
                     zhi = zhi + "GI"
-                    j = j + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "i" Then
                     zhi = zhi + "GJ"
-                    j = j + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "j" Then
                     zhi = zhi + "QB"
-                    j = j + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "k" Then
                     zhi = zhi + "QC"
-                    j = j + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "l" Then
                     zhi = zhi + "QD"
-                    j = j + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "m" Then
                     zhi = zhi + "QE"
-                    j = j + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "n" Then
                     zhi = zhi + "QF"
-                    j = j + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "o" Then
                     zhi = zhi + "QG"
-                    j = j + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "p" Then
                     zhi = zhi + "U"
-                    j = j + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "q" Then
                     zhi = zhi + "V"
-                    j = j + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "r" Then
                     zhi = zhi + "W"
-                    j = j + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "s" Then
                     zhi = zhi + "7D3"
-                    j = j + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "t" Then
                     zhi = zhi + "Y"
-                    j = j + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "u" Then
                     zhi = zhi + "Z"
-                    j = j + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "v" Then
                     zhi = zhi + "HG"
-                    j = j + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "w" Then
                     zhi = zhi + "h"
-                    j = j + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "x" Then
                     zhi = zhi + "HI"
-                    j = j + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "y" Then
                     zhi = zhi + "HJ"
-                    j = j + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "z" Then
                     zhi = zhi + "RB"
-                    j = j + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "0" Then
                     zhi = zhi + "AD"
-                    k = k + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "1" Then
                     zhi = zhi + "BD"
-                    k = k + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "2" Then
                     zhi = zhi + "CD"
-                    k = k + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "3" Then
                     zhi = zhi + "DD"
-                    k = k + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "4" Then
                     zhi = zhi + "4D3"
-                    k = k + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "5" Then
                     zhi = zhi + "5D3"
-                    k = k + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "6" Then
                     zhi = zhi + "6D3"
-                    k = k + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "7" Then
                     zhi = zhi + "7D3"
-                    k = k + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "8" Then
                     zhi = zhi + "8D3"
-                    k = k + 1
                 End If
                 If Mid(Trim(zhii), i, 1) = "9" Then
                     zhi = zhi + "9D3"
-                    k = k + 1
                 End If
             End If
         Next
@@ -373,7 +336,6 @@ Module beian
         If InStr(Left(zhi, 10), "3RDRD") Then
             ls = "未备案" & zhi
         Else
-            ls = "已经备案"
             ls = zhongwen(zhi)
         End If
         ' This applies to both the unfiled text and the decoded filing.
@@ -562,7 +524,7 @@ Module beian
         jkcxshu = jkcxshu + 1
 
 
-        Dim OHO As String
+        Dim miwen As String
         Dim ls As String
         If jkcxshu < 7 And InStr(beianjkb, "http://") = 0 Then
             If InStr(beianjka, "http://") <> 0 Then
@@ -585,7 +547,7 @@ Module beian
 
         End If
 
-        OHO = lobdotcna(Replace(beianjkc, "*yuming*", url))
+        miwen = lobdotcna(Replace(beianjkc, "*yuming*", url))
 
         '加密
         Dim shu As Object = 2
@@ -607,7 +569,7 @@ Module beian
         ' The key is shu times the length of the encoded url. Example: "ab" encodes to "Dvw", so
         ' the key is 6 * 3 = 18. The url is encoded as given, not lowercased, and uppercase
         ' letters add nothing to the length.
-        ls = cag.cagjm(OHO, shu * Len(zshu(url)))
+        ls = cag.cagjm(miwen, shu * Len(zshu(url)))
 
 
         GoTo LBLNEXT
