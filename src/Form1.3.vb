@@ -16,11 +16,11 @@ Partial Public Class Form1
         If Dir("data.txt", FileAttribute.Normal) <> "" Then
             Dim neirong As String = duqutxt("data.txt")
             If InStr(neirong, "[huiyuanming]") Then
-                Dim bbbbb() As String = Split(neirong, "[huiyuanming]")
-                If InStr(bbbbb(1), "|*|") Then
-                    Dim abcd() As String = Split(bbbbb(1), "|*|")
-                    Me.denglua.Text = abcd(0)
-                    Me.denglub.Text = abcd(1)
+                Dim huiyuan() As String = Split(neirong, "[huiyuanming]")
+                If InStr(huiyuan(1), "|*|") Then
+                    Dim zhanghao() As String = Split(huiyuan(1), "|*|")
+                    Me.denglua.Text = zhanghao(0)
+                    Me.denglub.Text = zhanghao(1)
                     If InStr(Me.denglua.Text, "@") Then
                         zhudenglu("denglu")
                     End If

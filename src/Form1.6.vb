@@ -29,7 +29,7 @@ Partial Public Class Form1
         End If
         Dim qian As String
         Dim hou As String
-        Dim www11 As String
+        Dim yuming As String
         Dim jiyt As String
 
         ' Only the lines kept above are read here. Lines without a dot are ignored.
@@ -41,13 +41,13 @@ Partial Public Class Form1
                         '处理不含【.】
                         '带有…… 长度处理
                     Else
-                        www11 = guolvza(Replace(jieguoarr(cjjgi), "|", "")) '调用函数过滤左右空格、居然代码
-                        If Not InStr(www11, ".") = 0 Then
+                        yuming = guolvza(Replace(jieguoarr(cjjgi), "|", "")) '调用函数过滤左右空格、居然代码
+                        If Not InStr(yuming, ".") = 0 Then
                             ' The name part is the text before the first dot. The suffix keeps the
                             ' dot and everything after it, so "abc.com.cn" gives "abc" and
                             ' ".com.cn".
-                            qian = Split(www11, ".")(0)
-                            hou = Mid(www11, Len(qian) + 1, Len(www11))
+                            qian = Split(yuming, ".")(0)
+                            hou = Mid(yuming, Len(qian) + 1, Len(yuming))
                             ' Val of non-numeric text is 0. A minimum of 0 lets every name
                             ' through.
                             If Len(guolv4.Text) > 0 Then
@@ -92,9 +92,9 @@ Partial Public Class Form1
                                     End If
                                 End If
                             End If
-                            If hangziguolv(www11) = "wu" Then
+                            If hangziguolv(yuming) = "wu" Then
                                 ' This adds six cells: the domain and five "." placeholders.
-                                DataGridView1.Rows.Add(Split(Replace(www11, "|", "") & ",.,.,.,.,.", ","))
+                                DataGridView1.Rows.Add(Split(Replace(yuming, "|", "") & ",.,.,.,.,.", ","))
 
                             End If
                         End If
@@ -341,16 +341,16 @@ xiayigeshuju2:
             Dim xm1 As StreamReader
             xm1 = New StreamReader(sr)
             ' StreamReader reads UTF-8 unless the file starts with a byte order mark.
-            Dim Symrxx As String = xm1.ReadToEnd
+            Dim neirong As String = xm1.ReadToEnd
             xm1.Close()
             sr.Close()
 
-            Symrxx = Replace(Replace(Replace(Replace(LCase(Symrxx), "www.", ""), "http://", ""), "https://", ""), " ", "") '组合域名文本
+            neirong = Replace(Replace(Replace(Replace(LCase(neirong), "www.", ""), "http://", ""), "https://", ""), " ", "") '组合域名文本
 
             Dim wen1() As String
             ' Lines are split on CRLF only. A file that uses bare LF line endings becomes a single
             ' line.
-            wen1 = Split(Symrxx, vbCrLf)
+            wen1 = Split(neirong, vbCrLf)
             For i = 0 To UBound(wen1)
                 If InStr(wen1(i), ".") > 0 Then
                     ' The text is added as it stands, with no per-line trimming as in manual
