@@ -86,7 +86,7 @@ Partial Public Class Form1
     End Function
 
     Private Sub shoudongkaitong_Click(sender As Object, e As EventArgs) Handles shoudongkaitong.Click
-        Shell("rundll32 url.dll FileProtocolHandler tencent://message/?uin=100200300&site=草根抢注工具&menu=yes", 2)
+        Shell("rundll32 url.dll FileProtocolHandler tencent://message/?uin=100200300&site=草根抢注工具&menu=yes", AppWinStyle.MinimizedFocus)
     End Sub
 
     Private Sub zhuce_Click(sender As Object, e As EventArgs) Handles zhuce.Click, denglu.Click

@@ -498,9 +498,9 @@ Module beian
         ' Unescapes configuration placeholders: "<|b>" to "<%", "<|h>" to CR LF, and the rest to
         ' space, quote, "#", "&" and apostrophe.
         zhi = zhi.Replace("<|b>", Chr(60) + Chr(37))
-        zhi = zhi.Replace("<|h>", Chr(13) + Chr(10))
+        zhi = zhi.Replace("<|h>", vbCrLf)
         zhi = zhi.Replace("<|g>", Chr(32))
-        zhi = zhi.Replace("<|d>", Chr(34))
+        zhi = zhi.Replace("<|d>", ControlChars.Quote)
         zhi = zhi.Replace("<|j>", Chr(35))
         zhi = zhi.Replace("<|l>", Chr(38))
         zhi = zhi.Replace("<|y>", Chr(39))
