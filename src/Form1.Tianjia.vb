@@ -1,8 +1,8 @@
 Imports System.Management
 Imports System.IO
 Imports System.Threading
-Imports System.net
-Imports System.text
+Imports System.Net
+Imports System.Text
 Imports System.Math
 Imports Microsoft.VisualBasic
 Imports System.Web
