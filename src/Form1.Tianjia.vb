@@ -39,7 +39,6 @@ Partial Public Class Form1
                 For cjjgi = 0 To UBound(jieguoarr)
                     If InStr(jieguoarr(cjjgi), ".") = 0 Then
                         '处理不含【.】
-                        '带有…… 长度处理
                     Else
                         yuming = guolvza(Replace(jieguoarr(cjjgi), "|", "")) '调用函数过滤左右空格、居然代码
                         If Not InStr(yuming, ".") = 0 Then
@@ -109,7 +108,6 @@ xiayigeshuju:
         ElseIf caijiymshu = 2 Then
             '精准查询
             caijiymsj = LCase(Replace(Replace(Replace(caijiymsj, ":", ""), "：", ""), "|未知", "无结果"))
-            Dim huoqustr As String
             Dim svd As String
             Dim svd2() As String
             Dim wjgyz() As String
@@ -117,7 +115,6 @@ xiayigeshuju:
             Dim k1 As Integer
             ' Unlike the first pass, this loop starts at index 0.
             jieguoarr = Split(caijiymsj, vbCrLf)
-            huoqustr = ""
             '精准查询 处理结果集合去除 无效数据
             For cjjgi = 0 To UBound(jieguoarr)
                 ' A line is used only if it has a dot and all nine labels. If any label is
